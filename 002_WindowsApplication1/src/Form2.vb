@@ -1,7 +1,7 @@
 Imports System.Text
 Public Class Form2
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Form3.Show()
+        Form1.Show()
         Me.Hide()
 
     End Sub
