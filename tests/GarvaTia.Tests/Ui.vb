@@ -1,5 +1,8 @@
 Imports System.Threading
 
+' The form tests share Application.OpenForms, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Runs each form test on a new thread, so that it gets new default instances (My.Forms).
 Module Ui
     Sub Run(ByVal body As Action)
