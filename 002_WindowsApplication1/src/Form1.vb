@@ -274,5 +274,10 @@ outofrangedepth:
         Label7.Text = "Oz"
     End Sub
 
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Printout.Show()
+        Printout.printform()
+    End Sub
+
 
 End Class
