@@ -22,6 +22,14 @@ Public Class PrintoutTests
     Public Sub PrintButtonPrintsThePrintoutAndKeepsItOpenOnlyWhenChecked()
         Ui.Run(
             Sub()
+                ' Shown minimized, Printout may be minimized without Mono knowing it, so it is shown here as
+                ' it stands while kept open, and given a second for the window manager to take it.
+                My.Forms.Printout.WindowState = FormWindowState.Normal
+                My.Forms.Printout.Show()
+                Dim shown = Stopwatch.StartNew()
+                While shown.ElapsedMilliseconds < 1000
+                    Application.DoEvents()
+                End While
                 Dim before = PageCount()
                 My.Forms.Form1.Show()
                 My.Forms.Form1.Button7.PerformClick()
