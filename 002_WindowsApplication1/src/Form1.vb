@@ -124,13 +124,13 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Val gives 0 for an empty or non-numeric box, so such input fails the lower bound and
         ' goes to the message.
-        If (Val(TextBox2.Text) < 0.0001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox2.Text) < 0.0001) Or (Val(TextBox2.Text) > 10000) Then GoTo outofrange
         If (RadioButton3.Checked = True) Then wi = Val(TextBox2.Text)
         ' Width is held in mils for every formula, so a value entered in mm is scaled up here.
         If (RadioButton4.Checked = True) Then wi = Val(TextBox2.Text) * 39.4
-        If (Val(TextBox3.Text) < 0.000001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox3.Text) < 0.000001) Or (Val(TextBox3.Text) > 10000) Then GoTo outofrange
         Cu = Val(TextBox3.Text)
-        If (Val(TextBox5.Text) < 0.000001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox5.Text) < 0.000001) Or (Val(TextBox5.Text) > 10000) Then GoTo outofrange
         ext = Val(TextBox5.Text)
 
         ' Th comes out in mils because wi is always in mils here. For example Cu 1 A, wi 10 mils
@@ -159,11 +159,11 @@ outofrange:
         If (RadioButton2.Checked = True) Then Th = Val(TextBox1.Text)
         If (RadioButton5.Checked = True) Then Th = Val(TextBox1.Text) / 25.4
 
-        If (Val(TextBox2.Text) < 0.0001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox2.Text) < 0.0001) Or (Val(TextBox2.Text) > 10000) Then GoTo outofrange
         If (RadioButton3.Checked = True) Then wi = Val(TextBox2.Text)
         If (RadioButton4.Checked = True) Then wi = Val(TextBox2.Text) * 39.4
 
-        If (Val(TextBox3.Text) < 0.000001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox3.Text) < 0.000001) Or (Val(TextBox3.Text) > 10000) Then GoTo outofrange
         Cu = Val(TextBox3.Text)
         ext = 205.3 * Cu ^ 2 * wi ^ (-1.15) * Th ^ (-1)
         TextBox5.Text = Format(ext, "###.#")
@@ -182,11 +182,11 @@ outofrange:
         If (RadioButton1.Checked = True) Then Th = Val(TextBox1.Text) * 1.3
         If (RadioButton2.Checked = True) Then Th = Val(TextBox1.Text)
         If (RadioButton5.Checked = True) Then Th = Val(TextBox1.Text) / 25.4
-        If (Val(TextBox2.Text) < 0.0001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox2.Text) < 0.0001) Or (Val(TextBox2.Text) > 10000) Then GoTo outofrange
         If (RadioButton3.Checked = True) Then wi = Val(TextBox2.Text)
         If (RadioButton4.Checked = True) Then wi = Val(TextBox2.Text) * 39.4
 
-        If (Val(TextBox5.Text) < 0.000001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox5.Text) < 0.000001) Or (Val(TextBox5.Text) > 10000) Then GoTo outofrange
         ext = Val(TextBox5.Text)
 
         ' The square root undoes Cu ^ 2 in the same relation that Button2 solves.
@@ -206,9 +206,9 @@ outofrange:
         If (RadioButton1.Checked = True) Then Th = Val(TextBox1.Text) * 1.3
         If (RadioButton2.Checked = True) Then Th = Val(TextBox1.Text)
         If (RadioButton5.Checked = True) Then Th = Val(TextBox1.Text) / 25.4
-        If (Val(TextBox3.Text) < 0.000001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox3.Text) < 0.000001) Or (Val(TextBox3.Text) > 10000) Then GoTo outofrange
         Cu = Val(TextBox3.Text)
-        If (Val(TextBox5.Text) < 0.000001) Or (Val(TextBox1.Text) > 10000) Then GoTo outofrange
+        If (Val(TextBox5.Text) < 0.000001) Or (Val(TextBox5.Text) > 10000) Then GoTo outofrange
         ext = Val(TextBox5.Text)
 
         ' The exponent -0.8696 is about -1/1.15, which undoes wi ^ (-1.15) so that the width comes
@@ -216,6 +216,8 @@ outofrange:
         wi = (ext / (205.3 * (Cu ^ 2) * (Th ^ (-1)))) ^ (-0.8696)
         If (RadioButton4.Checked = True) Then wi = wi * 0.0254
         TextBox2.Text = Format(wi, "###.#")
+        ' Widths in mm are mostly under 1, so they keep three decimals.
+        If (RadioButton4.Checked = True) Then TextBox2.Text = Format(wi, "###.###")
         Exit Sub
 outofrange:
 
@@ -224,7 +226,7 @@ outofrange:
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        If (Val(TextBox5.Text) < 0.0001) Or (Val(TextBox1.Text) > 1000) Then GoTo outofrange
+        If (Val(TextBox5.Text) < 0.0001) Or (Val(TextBox5.Text) > 1000) Then GoTo outofrange
         ext = Val(TextBox5.Text)
         ' Depth is limited to 0 to 0.5, the range where the scaling below runs from the external
         ' value to about the mid-board value.

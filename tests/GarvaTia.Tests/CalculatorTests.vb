@@ -32,7 +32,7 @@ Public Class CalculatorTests
                 Assert.Equal("10", form.TextBox2.Text)
                 form.RadioButton4.Checked = True
                 form.Button3.PerformClick()
-                Assert.Equal(".3", form.TextBox2.Text)
+                Assert.Equal(".254", form.TextBox2.Text)
             End Sub)
     End Sub
 
